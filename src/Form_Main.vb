@@ -64,7 +64,7 @@ Public Class Form_Main
 
     Private Sub Ux_Ok_UxClick(ByVal sender As Object) Handles Ux_Ok.UxClick
         ' Trimming means whitespace-only input plays nothing.
-        Dim Text As String = Trim(Me.Text_01.Text)
+        Dim Text As String = Me.Text_01.Text.Trim()
         If Text <> String.Empty Then
             Call Voice.Play(Text, "")
         End If
