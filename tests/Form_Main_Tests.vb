@@ -3,6 +3,7 @@ Public Class Form_Main_Tests
 
     <Fact>
     Public Sub Start_OpensCentredWithIconAndCaretInTextAndStampsToday()
+        Microsoft.Win32.Registry.CurrentUser.DeleteSubKeyTree("Software\Soltato", False)
         Using Form As Form_Main = NewForm()
             Dim Area As Rectangle = Screen.PrimaryScreen.WorkingArea
             Assert.Equal(New Point(Area.X + (Area.Width - Form.Width) \ 2, Area.Y + (Area.Height - Form.Height) \ 2), Form.Location)
