@@ -2,7 +2,7 @@
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
-''' Drives Form_Main as its user does: real mouse and key events from xdotool on the test display,
+''' Drives Form_Main as its user does: real mouse events from xdotool on the test display,
 ''' pumped by the test's own thread, and a listener on 127.0.0.1:9500 in place of the voice server
 ''' that records each request the Engine sends.
 ''' </summary>
