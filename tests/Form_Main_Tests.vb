@@ -1,4 +1,4 @@
-''' <summary>The jobs of the window, each through Form_Main as the program opens it.</summary>
+''' <summary>What the window does for its user, each through Form_Main as the program opens it.</summary>
 Public Class Form_Main_Tests
 
     <Fact>

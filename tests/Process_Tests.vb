@@ -1,4 +1,4 @@
-''' <summary>The jobs that end the process, each run through App.exe as a child process.</summary>
+''' <summary>What ends the process, each run through App.exe as a child process.</summary>
 Public Class Process_Tests
 
     ''' <summary>Starts App.exe, runs Check on it, and ends it if it is still running.</summary>
